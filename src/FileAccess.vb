@@ -1,0 +1,230 @@
+Imports System.IO
+Imports System.Text
+Imports System.Text.RegularExpressions
+Imports System.Text.UTF8Encoding
+
+Module FileAccess
+    ''' <summary>
+    ''' Replaced on every successful open with the detected encoding, which is Nothing when
+    ''' detection gives no answer.
+    ''' </summary>
+    Public ActiveEncode As Encoding = Encoding.GetEncoding("shift-jis")
+
+    ''' <summary>
+    ''' With no unsaved edits this does nothing. Cancel leaves the text and ActiveFile untouched. No
+    ''' discards the edits without saving.
+    ''' </summary>
+    Public Sub SetNewFile()
+        If (ChkEdited()) Then
+            Dim ans As DialogResult = FileSaveQuestion()
+            If (ans = DialogResult.Cancel) Then
+                Exit Sub
+            End If
+            If (ans = DialogResult.Yes) Then
+                SaveOn()
+            End If
+
+            ActiveFile = ""
+            MainWindow.EditControl1.EditBox.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An existing path is saved directly; otherwise the user is asked for one, and a cancelled
+    ''' dialog yields Nothing, which FileSave ignores.
+    ''' </summary>
+    Public Sub SaveOn()
+        If (My.Computer.FileSystem.FileExists(ActiveFile)) Then
+            FileSave(ActiveFile, MainWindow.EditControl1.EditBox.Text)
+        Else
+            FileSave(FileSaveDialog(), MainWindow.EditControl1.EditBox.Text)
+        End If
+    End Sub
+
+    Public Function FileOpenDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
+                                                                   "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
+                                                                   "構成ファイル(*.ini)|*.ini|" + _
+                                                                   "すべてのファイル(*.*)|*.*")
+
+        Dim OpenFile As New System.Windows.Forms.OpenFileDialog()
+
+        ' The initial folder is set only when ActiveFile exists on disk; otherwise the dialog
+        ' picks its own.
+        OpenFile.FileName = Path.GetFileName(ActiveFile)
+        If (My.Computer.FileSystem.FileExists(ActiveFile)) Then
+            If (My.Computer.FileSystem.DirectoryExists(Path.GetDirectoryName(ActiveFile)) = False) Then
+                OpenFile.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+            Else
+                OpenFile.InitialDirectory = Path.GetDirectoryName(ActiveFile)
+            End If
+        End If
+
+        OpenFile.Filter = Mask
+        OpenFile.FilterIndex = 1
+        OpenFile.Title = "ファイルを開く"
+
+        ' Puts the current directory back after the dialog, so relative paths such as help.pdf
+        ' keep resolving against the same folder.
+        OpenFile.RestoreDirectory = True
+        OpenFile.CheckFileExists = True
+        OpenFile.CheckPathExists = True
+
+        If (OpenFile.ShowDialog() = DialogResult.OK) Then
+            Return OpenFile.FileName
+        Else
+            ' Callers get Nothing when the user cancels.
+            Return Nothing
+        End If
+    End Function
+
+    Public Function FileSaveDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
+                                                                   "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
+                                                                   "構成ファイル(*.ini)|*.ini|" + _
+                                                                   "すべてのファイル(*.*)|*.*")
+
+
+        Dim SaveFile As New System.Windows.Forms.SaveFileDialog()
+
+        SaveFile.FileName = Path.GetFileName(ActiveFile)
+        If (My.Computer.FileSystem.FileExists(ActiveFile)) Then
+            If (My.Computer.FileSystem.DirectoryExists(Path.GetDirectoryName(ActiveFile)) = False) Then
+                SaveFile.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+            Else
+                SaveFile.InitialDirectory = Path.GetDirectoryName(ActiveFile)
+            End If
+        End If
+
+        SaveFile.Filter = Mask
+        Dim typesel As Byte
+        ' FilterIndex is 1-based, so content types 0 to 2 map to filters 1 to 3. Any other index,
+        ' including -1 with no selection, picks all files (4).
+        Select Case MainWindow.Toolbar_Contenttype.SelectedIndex
+            Case 0
+                typesel = 1
+            Case 1
+                typesel = 2
+            Case 2
+                typesel = 3
+            Case Else
+                typesel = 4
+        End Select
+        SaveFile.FilterIndex = typesel
+        SaveFile.Title = "ファイルの保存"
+
+        SaveFile.RestoreDirectory = True
+        SaveFile.OverwritePrompt = True
+        SaveFile.CheckPathExists = True
+
+        If (SaveFile.ShowDialog() = DialogResult.OK) Then
+            Return SaveFile.FileName
+        Else
+            Return Nothing
+        End If
+    End Function
+
+    Public Sub SetActiveFile(ByVal Filepath As String)
+        ActiveFile = Filepath
+        MainWindow.SetTitleFileName(Path.GetFileName(ActiveFile))
+        ChangeTypeEdit(Path.GetExtension(ActiveFile))
+    End Sub
+
+    Public Sub FileOpen(ByVal Filepath As String)
+        If (My.Computer.FileSystem.FileExists(Filepath)) Then
+            Try
+                Dim tstream As New FileStream(Filepath, FileMode.Open, System.IO.FileAccess.Read)
+                Dim getbytes() As Byte
+                ' ReDim takes the upper bound, so Length - 1 gives exactly Length bytes; an empty
+                ' file gives an empty array.
+                ReDim getbytes(tstream.Length - 1)
+                tstream.Read(getbytes, 0, getbytes.Length)
+                tstream.Close()
+
+                ' Nothing means the detector could not decide, and the framework then reads the
+                ' file with its default encoding.
+                Dim objenc As Object = CharFunc.GetCode(getbytes)
+                Dim enc As Encoding = objenc
+
+                Dim ftext As String = ""
+                If (objenc IsNot Nothing) Then
+                    ftext = enc.GetString(getbytes)
+                Else
+                    ftext = My.Computer.FileSystem.ReadAllText(Filepath)
+                End If
+
+                ' The file is read before this prompt, so a file that fails to load never asks to
+                ' save the current edits.
+                SetNewFile()
+                MainWindow.EditControl1.EditBox.Text = ftext
+                ' FileSave writes with Encoding.Default, not with this value.
+                ActiveEncode = enc
+
+                SetActiveFile(Filepath)
+                SetStatbar("ファイルを開きました", Nothing)
+            Catch ex As Exception
+                ErrorDialog(1)
+            End Try
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' For a String, = Nothing is true for both Nothing and "", so a cancelled save dialog writes
+    ''' nothing.
+    ''' </summary>
+    Public Sub FileSave(ByVal Filepath As String, ByVal Contents As String)
+        Try
+            If (Filepath = Nothing) Then
+                Exit Sub
+            End If
+            Dim exec As New StreamWriter(Filepath, False, Encoding.Default)
+            ' LF and CRLF both become CRLF; a lone CR is left as is. Example: "a" LF "b" CRLF "c"
+            ' becomes "a" CRLF "b" CRLF "c".
+            Dim sencode As String = Regex.Replace(Contents, "\r?\n", vbCrLf)
+
+            exec.Write(sencode)
+            exec.Close()
+        Catch ex As Exception
+            ErrorDialog(1)
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Only the first path is opened; the rest are ignored.
+    ''' </summary>
+    Public Sub fileOpenMulti(ByVal Files() As String)
+
+        FileOpen(Files(0))
+
+    End Sub
+
+    ''' <summary>
+    ''' Case-insensitive: .htm and .html give 1, .ini gives 2, and anything else, including no
+    ''' extension, gives 0.
+    ''' </summary>
+    Public Sub ChangeTypeEdit(ByVal Kak As String)
+        Dim newidp As String = Kak.ToLower
+        Dim typsel As Byte
+
+        If (newidp = ".htm") Then
+            typsel = 1
+        ElseIf (newidp = ".html") Then
+            typsel = 1
+        ElseIf (newidp = ".ini") Then
+            typsel = 2
+        Else
+            typsel = 0
+        End If
+
+        MainWindow.Toolbar_Contenttype.SelectedIndex = typsel
+    End Sub
+
+    Public Sub OpenHelp()
+        MainWindow.SetActive(False)
+        ' Process.Start opens the file with its associated viewer and returns without waiting, so
+        ' the window is reactivated at once.
+        System.Diagnostics.Process.Start("help.pdf")
+        MainWindow.SetActive(True)
+    End Sub
+
+End Module
