@@ -152,7 +152,8 @@ Public Class EditControl
 
     Private Sub EditControlOnHtml(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        If e.KeyCode = Keys.Enter Then
+        ' The tag goes in only while 書式 > [Enter]キーで改行タグを挿入 (BrTagOnEnter) is on.
+        If e.KeyCode = Keys.Enter And My.Settings.BrTagOnEnter Then
             If (e.Modifiers And Keys.Shift) <> Keys.Shift Then
                 ' The selection is kept after "<br>". The key is not marked handled, so the
                 ' newline is still typed after it.
@@ -269,7 +270,6 @@ Public Class EditControl
 
         ' All dropped paths are passed in one call, in the order the drop supplied them.
         Call FileAccess.fileOpenMulti(fileName)
-        EditBox.Controls.RemoveAt(0)
     End Sub
 
 End Class

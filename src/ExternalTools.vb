@@ -7,7 +7,7 @@ Module ExternalTools
                 Dim viewer As New Process
                 With viewer.StartInfo
                     .FileName = AppDomain.CurrentDomain.BaseDirectory & "/Tools/" & c
-                    .Arguments = QuoteArgument(MainWindow.Text_Editing_Box.Text)
+                    .Arguments = QuoteArgument(MainWindow.EditControl1.EditBox.Text)
                     .WindowStyle = ProcessWindowStyle.Hidden
                 End With
                 viewer.Start()
@@ -27,7 +27,7 @@ Module ExternalTools
                     xkl.Start()
                     ' The editor text goes to the tool's standard input, and closing the stream
                     ' marks the end of input.
-                    xkl.StandardInput.Write(MainWindow.Text_Editing_Box.Text)
+                    xkl.StandardInput.Write(MainWindow.EditControl1.EditBox.Text)
                     xkl.StandardInput.Flush()
                     xkl.StandardInput.Close()
 

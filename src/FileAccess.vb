@@ -151,20 +151,49 @@ Module FileAccess
                     ftext = My.Computer.FileSystem.ReadAllText(Filepath)
                 End If
 
-                ' The file is read before this prompt, so a file that fails to load never asks to
-                ' save the current edits.
-                SetNewFile()
-                MainWindow.EditControl1.EditBox.Text = ftext
-                ' FileSave writes with Encoding.Default, not with this value.
-                ActiveEncode = enc
-
-                SetActiveFile(Filepath)
-                SetStatbar("ファイルを開きました", Nothing)
+                ShowOpenedText(ftext, enc, Filepath)
             Catch ex As Exception
                 ErrorDialog(1)
             End Try
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Downloads an http(s) address and opens its text as FileOpen opens a file. ActiveFile then
+    ''' holds the address, which is no local path, so SaveOn asks for one.
+    ''' </summary>
+    Public Sub InetDownloadStart(ByVal Url As String)
+        Try
+            Dim getbytes() As Byte
+            Using client As New System.Net.WebClient()
+                getbytes = client.DownloadData(Url)
+            End Using
+
+            Dim enc As Encoding = CharFunc.GetCode(getbytes)
+            Dim ftext As String
+            If (enc IsNot Nothing) Then
+                ftext = enc.GetString(getbytes)
+            Else
+                ftext = Encoding.Default.GetString(getbytes)
+            End If
+
+            ShowOpenedText(ftext, enc, New Uri(Url).GetLeftPart(UriPartial.Path))
+        Catch ex As Exception
+            ErrorDialog(_ERROR.ON_INTERNET)
+        End Try
+    End Sub
+
+    Private Sub ShowOpenedText(ByVal ftext As String, ByVal enc As Encoding, ByVal Filepath As String)
+        ' The text is read before this prompt, so a file that fails to load never asks to
+        ' save the current edits.
+        SetNewFile()
+        MainWindow.EditControl1.EditBox.Text = ftext
+        ' FileSave writes with Encoding.Default, not with this value.
+        ActiveEncode = enc
+
+        SetActiveFile(Filepath)
+        SetStatbar("ファイルを開きました", Nothing)
     End Sub
 
     ''' <summary>
@@ -183,6 +212,8 @@ Module FileAccess
 
             exec.Write(sencode)
             exec.Close()
+            SetActiveFile(Filepath)
+            MainWindow.EditControl1.EditBox.Modified = False
         Catch ex As Exception
             ErrorDialog(1)
         End Try

@@ -649,7 +649,6 @@ Partial Class MainWindow
         Me.Controls.Add(Me.Statbar)
         Me.Controls.Add(Me.MainMenu)
         Me.Controls.Add(Me.ToolStripPanel1)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("Location", My.MySettings.Default, "WindowLocation", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DataBindings.Add(New System.Windows.Forms.Binding("StartPosition", My.MySettings.Default, "WindowLocation", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MainMenu

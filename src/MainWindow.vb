@@ -51,8 +51,9 @@ Public Class MainWindow
         ShowToolbar()
     End Sub
     Private Sub MainWindow_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        ' This runs on every resize, so the last size is what persists.
-        My.Settings.WindowSize = Me.Size
+        ' This runs on every resize, so the last size is what persists. The designer's size,
+        ' set before the window is shown, would overwrite the saved size before LoadProfile.
+        If Me.Visible Then My.Settings.WindowSize = Me.Size
     End Sub
 
     Private Sub Networkmenu_UpFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Networkmenu_UpFTP.Click
@@ -84,6 +85,7 @@ Public Class MainWindow
             SplitContainer.Panel2Collapsed = True
             FileAccess.SetNewFile()
             SetTitleFileName("無題")
+            LoadProfile(1)
         Catch
             OnError.ErrorDialog(0)
             Exit Sub
@@ -91,6 +93,7 @@ Public Class MainWindow
     End Sub
 
     Private Sub MainWindow_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ChkCmdLine()
     End Sub
 
 #Region "編集"
@@ -165,6 +168,8 @@ Public Class MainWindow
         WordWrap()
     End Sub
     Private Sub Formatmenu_Br_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Formatmenu_Br.Click
+        ' CheckOnClick has already toggled the check, as in WordWrap().
+        My.Settings.BrTagOnEnter = Formatmenu_Br.Checked
     End Sub
     ''' <summary>
     ''' The indexes follow the combo items Text, HTML and INI. Only HTML shows the line break
@@ -221,7 +226,7 @@ Public Class MainWindow
 #End Region
 
 #Region "その他のメニュー"
-    Private Sub ContentType_SelectIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ContentType_SelectIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toolbar_Contenttype.SelectedIndexChanged
         ChangeContentType()
     End Sub
 
@@ -258,6 +263,13 @@ Public Class MainWindow
     End Sub
 
     Private Sub Editmenu_TXTCom_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Editmenu_TXTCom.Click
+        ExternalTools.RunFromClipboard(Clipboard.GetText())
+    End Sub
+    Private Sub ErrorWaitExiting_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles エラー発生時の緊急終了を猶予するToolStripMenuItem.Click
+        With エラー発生時の緊急終了を猶予するToolStripMenuItem
+            .Checked = Common.ChangeBoolean(.Checked)
+            My.Settings.OnErrorWaitExiting = .Checked
+        End With
     End Sub
     Private Sub ListBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditControl1.DragEnter
         'ドラッグされているデータがファイルか調べる

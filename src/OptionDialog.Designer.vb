@@ -337,6 +337,8 @@ Partial Class OptionDialog
         'CheckBox5
         '
         Me.CheckBox5.AutoSize = True
+        Me.CheckBox5.Checked = My.MySettings.Default.FixToolbar
+        Me.CheckBox5.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "FixToolbar", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox5.Location = New System.Drawing.Point(3, 3)
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -348,6 +350,8 @@ Partial Class OptionDialog
         'CheckBox6
         '
         Me.CheckBox6.AutoSize = True
+        Me.CheckBox6.Checked = My.MySettings.Default.StatbarVisible
+        Me.CheckBox6.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "StatbarVisible", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox6.Location = New System.Drawing.Point(3, 25)
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(156, 16)

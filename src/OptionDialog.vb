@@ -14,6 +14,12 @@ Public Class OptionDialog
         Me.Close()
     End Sub
 
+    Private Sub Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Saves as OK does and takes a new snapshot, so a later Cancel returns to these values.
+        My.Settings.Save()
+        BeforeChgOptions.Load()
+    End Sub
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         MessageBox.Show("表示位置をリセットしますか？", "Markup Lunguage Writer", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
     End Sub

@@ -3,6 +3,13 @@ Namespace My
     Partial Friend Class MyApplication
 
         Public Sub AppStartup() Handles Me.Startup
+            ' Every file in the Tools folder beside the program may be run by テキスト変換.
+            Dim tools As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tools")
+            If IO.Directory.Exists(tools) Then
+                For Each tool As String In IO.Directory.GetFiles(tools)
+                    ExternalTools.liststr.Add(IO.Path.GetFileName(tool))
+                Next
+            End If
         End Sub
 
         Public Sub UnhandledError() Handles Me.UnhandledException
