@@ -254,7 +254,12 @@ Module FileAccess
         MainWindow.SetActive(False)
         ' Process.Start opens the file with its associated viewer and returns without waiting, so
         ' the window is reactivated at once.
-        System.Diagnostics.Process.Start("help.pdf")
+        Try
+            System.Diagnostics.Process.Start("help.pdf")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono gives up on a document before it tries xdg-open, so that is called here.
+            System.Diagnostics.Process.Start("xdg-open", "help.pdf")
+        End Try
         MainWindow.SetActive(True)
     End Sub
 
