@@ -8,9 +8,19 @@ Module Editor
         End Get
     End Property
 
+    Public ReadOnly Property Settings As Global.MarkupLanguageNotepad.My.MySettings
+        Get
+            Return Global.MarkupLanguageNotepad.My.MySettings.Default
+        End Get
+    End Property
+
     Public Sub Fresh(Optional ByVal reply As DialogResult = DialogResult.Yes)
         Dialogs.Reset(reply)
-        If Not Win.Visible Then Win.Show()
+        If Not Win.Visible Then
+            Win.Show()
+            Application.DoEvents()
+            Dialogs.Shown.Clear()
+        End If
         Win.EditControl1.EditBox.Text = ""
         Win.EditControl1.EditBox.Modified = False
         Common.ActiveFile = ""
@@ -22,4 +32,18 @@ Module Editor
         IO.Directory.CreateDirectory(dir)
         Return IO.Path.Combine(dir, name)
     End Function
+
+    Public Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
+
+    ''' <summary>
+    ''' Calls a control's protected event raiser, as a key press or a drop would.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Control, ByVal raiser As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
+    End Sub
 End Module

@@ -1,15 +1,79 @@
+Imports System.Text
+
 Public Class FileTests
     <Fact>
     Public Sub FileOpenShowsShiftJisHtmlWithItsNameAndType()
         Fresh()
         Dim path = TempFile("sjis.html")
-        IO.File.WriteAllBytes(path, Text.Encoding.GetEncoding(932).GetBytes("<p>日本語のテキスト</p>"))
+        IO.File.WriteAllBytes(path, Encoding.GetEncoding(932).GetBytes("<p>日本語のテキスト</p>"))
 
         FileAccess.FileOpen(path)
 
-        Console.WriteLine("thread " & Threading.Thread.CurrentThread.ManagedThreadId & String.Join("|", Dialogs.Shown))
         Assert.Equal("<p>日本語のテキスト</p>", Win.EditControl1.EditBox.Text)
         Assert.Equal("sjis.html - Markup Lunguage Writer", Win.Text)
         Assert.Equal(CInt(Consts.CONTENTTYPE_HTML), Win.Toolbar_Contenttype.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub SavingWritesCrLfAndMarksTheTextAsSaved()
+        Fresh()
+        Dim path = TempFile("saved.ini")
+        Win.EditControl1.EditBox.Text = "a" & vbLf & "b"
+        Win.EditControl1.EditBox.Modified = True
+
+        FileAccess.FileSave(path, Win.EditControl1.EditBox.Text)
+
+        Assert.Equal("a" & vbCrLf & "b", IO.File.ReadAllText(path))
+        Assert.False(AccessControl.ChkEdited())
+        Assert.Equal(path, Common.ActiveFile)
+        Assert.Equal("saved.ini - Markup Lunguage Writer", Win.Text)
+        Assert.Equal(CInt(Consts.CONTENTTYPE_INIF), Win.Toolbar_Contenttype.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub DroppedFileOpens()
+        Fresh()
+        Dim path = TempFile("dropped.txt")
+        IO.File.WriteAllText(path, "dropped text")
+
+        Raise(Win.EditControl1.EditBox, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {path}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+
+        Assert.Equal("dropped text", Win.EditControl1.EditBox.Text)
+        Assert.Empty(Dialogs.Shown)
+    End Sub
+
+    <Theory>
+    <InlineData("utf-8", "日本語")>
+    <InlineData("euc-jp", "日本語")>
+    <InlineData("iso-2022-jp", "日本語")>
+    <InlineData("utf-16", "abc")>
+    Public Sub GetCodeTellsTheEncodingApart(ByVal name As String, ByVal sample As String)
+        Dim enc = Encoding.GetEncoding(name)
+        Assert.Equal(enc.CodePage, CharFunc.GetCode(enc.GetBytes(sample)).CodePage)
+    End Sub
+
+    <Fact>
+    Public Sub GetCodeGivesNothingForPlainAsciiAndBinary()
+        Assert.Null(CharFunc.GetCode(Encoding.ASCII.GetBytes("plain")))
+        Assert.Null(CharFunc.GetCode({&H1, &H2, &H3}))
+    End Sub
+
+    <Fact>
+    Public Sub ErrorDialogPromptsForAndWritesABugReport()
+        Fresh(DialogResult.Yes)
+        Dim here = Environment.CurrentDirectory
+        Dim dir = IO.Path.GetDirectoryName(TempFile("x"))
+        IO.File.Delete(IO.Path.Combine(dir, ErrorReporting.BUG_REPORT_FILE))
+        Try
+            Environment.CurrentDirectory = dir
+            OnError.ErrorDialog(OnError._ERROR.FILE_ACCESS)
+        Finally
+            Environment.CurrentDirectory = here
+        End Try
+
+        Assert.Contains("An error occured please file a bug report", Dialogs.Shown)
+        Dim report = IO.File.ReadAllText(IO.Path.Combine(dir, ErrorReporting.BUG_REPORT_FILE))
+        Assert.Contains("Code: 1", report)
+        Assert.Contains("Markup Lunguage Writer Beta2", report)
     End Sub
 End Class
