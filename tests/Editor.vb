@@ -24,6 +24,7 @@ Module Editor
         Win.EditControl1.EditBox.Text = ""
         Win.EditControl1.EditBox.Modified = False
         Common.ActiveFile = ""
+        Win.Toolbar_Contenttype.SelectedIndex = Consts.CONTENTTYPE_TEXT
         Application.DoEvents()
     End Sub
 
