@@ -170,15 +170,9 @@ Module FileAccess
                 getbytes = client.DownloadData(Url)
             End Using
 
+            ' As in FileOpen, text the detector can't place is read with the default encoding.
             Dim enc As Encoding = CharFunc.GetCode(getbytes)
-            Dim ftext As String
-            If (enc IsNot Nothing) Then
-                ftext = enc.GetString(getbytes)
-            Else
-                ftext = Encoding.Default.GetString(getbytes)
-            End If
-
-            ShowOpenedText(ftext, enc, New Uri(Url).GetLeftPart(UriPartial.Path))
+            ShowOpenedText(If(enc, Encoding.Default).GetString(getbytes), enc, New Uri(Url).GetLeftPart(UriPartial.Path))
         Catch ex As Exception
             ErrorDialog(_ERROR.ON_INTERNET)
         End Try
