@@ -11,23 +11,27 @@ Module FileAccess
     Public ActiveEncode As Encoding = Encoding.GetEncoding("shift-jis")
 
     ''' <summary>
-    ''' With no unsaved edits this does nothing. Cancel leaves the text and ActiveFile untouched. No
-    ''' discards the edits without saving.
+    ''' Asks first only when there are unsaved edits. Cancel leaves the text and ActiveFile
+    ''' untouched and gives False. No discards the edits without saving.
     ''' </summary>
-    Public Sub SetNewFile()
+    Public Function SetNewFile() As Boolean
         If (ChkEdited()) Then
             Dim ans As DialogResult = FileSaveQuestion()
             If (ans = DialogResult.Cancel) Then
-                Exit Sub
+                Return False
             End If
             If (ans = DialogResult.Yes) Then
                 SaveOn()
             End If
-
-            ActiveFile = ""
-            MainWindow.EditControl1.EditBox.Text = ""
         End If
-    End Sub
+
+        ActiveFile = ""
+        MainWindow.EditControl1.EditBox.Text = ""
+        ' Under Mono setting Text leaves Modified as it was.
+        MainWindow.EditControl1.EditBox.Modified = False
+        MainWindow.SetTitleFileName()
+        Return True
+    End Function
 
     ''' <summary>
     ''' An existing path is saved directly; otherwise the user is asked for one, and a cancelled
@@ -181,8 +185,9 @@ Module FileAccess
     Private Sub ShowOpenedText(ByVal ftext As String, ByVal enc As Encoding, ByVal Filepath As String)
         ' The text is read before this prompt, so a file that fails to load never asks to
         ' save the current edits.
-        SetNewFile()
+        If Not SetNewFile() Then Exit Sub
         MainWindow.EditControl1.EditBox.Text = ftext
+        MainWindow.EditControl1.EditBox.Modified = False
         ' FileSave writes with Encoding.Default, not with this value.
         ActiveEncode = enc
 

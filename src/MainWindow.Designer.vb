@@ -294,7 +294,6 @@ Partial Class MainWindow
         '
         Me.Viewmenu_Toolbar.Checked = My.MySettings.Default.ToolbarNomalVisible
         Me.Viewmenu_Toolbar.CheckOnClick = True
-        Me.Viewmenu_Toolbar.CheckState = System.Windows.Forms.CheckState.Checked
         Me.Viewmenu_Toolbar.Name = "Viewmenu_Toolbar"
         Me.Viewmenu_Toolbar.Size = New System.Drawing.Size(186, 22)
         Me.Viewmenu_Toolbar.Text = "ツールバー(&T)"
@@ -303,7 +302,6 @@ Partial Class MainWindow
         '
         Me.Viewmenu_Stat.Checked = My.MySettings.Default.StatbarVisible
         Me.Viewmenu_Stat.CheckOnClick = True
-        Me.Viewmenu_Stat.CheckState = System.Windows.Forms.CheckState.Checked
         Me.Viewmenu_Stat.Name = "Viewmenu_Stat"
         Me.Viewmenu_Stat.Size = New System.Drawing.Size(186, 22)
         Me.Viewmenu_Stat.Text = "ステータスバー(&S)"
@@ -363,7 +361,6 @@ Partial Class MainWindow
         'エラー発生時の緊急終了を猶予するToolStripMenuItem
         '
         Me.エラー発生時の緊急終了を猶予するToolStripMenuItem.Checked = My.MySettings.Default.OnErrorWaitExiting
-        Me.エラー発生時の緊急終了を猶予するToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.エラー発生時の緊急終了を猶予するToolStripMenuItem.Name = "エラー発生時の緊急終了を猶予するToolStripMenuItem"
         Me.エラー発生時の緊急終了を猶予するToolStripMenuItem.Size = New System.Drawing.Size(275, 22)
         Me.エラー発生時の緊急終了を猶予するToolStripMenuItem.Text = "エラー発生時の緊急終了を猶予する(Beta)"

@@ -63,8 +63,8 @@ Public Class MainWindow
 
 
     ''' <summary>
-    ''' Process 1 restores the window size and the content type and applies the type. Process 2
-    ''' restores the type and reapplies word wrap. Any other value does nothing.
+    ''' Process 1 restores the window size and the content type, and applies the type and the saved
+    ''' toolbar grip. Process 2 restores the type and reapplies word wrap. Any other value does nothing.
     ''' </summary>
     Private Sub LoadProfile(ByVal Process As Byte)
         Select Case Process
@@ -72,6 +72,7 @@ Public Class MainWindow
                 Me.Size = My.Settings.WindowSize
                 Toolbar_Contenttype.SelectedIndex = My.Settings.ContentType
                 ChangeContentType()
+                FixToolbars()
             Case 2
                 Toolbar_Contenttype.SelectedIndex = My.Settings.ContentType
                 WordWrap()
@@ -197,9 +198,10 @@ Public Class MainWindow
 
 #Region "表示"
     Public Sub ShowToolbar()
-        ' Toolbar_Nomal.Visible is also bound to this setting.
-        Toolbar_Nomal.Visible = Viewmenu_Toolbar.Checked
+        ' Toolbar_Nomal.Visible is also bound to this setting, which is set first: the binding
+        ' writes the setting back into Visible as the bar appears.
         My.Settings.ToolbarNomalVisible = Viewmenu_Toolbar.Checked
+        Toolbar_Nomal.Visible = Viewmenu_Toolbar.Checked
     End Sub
     Public Sub FixToolbars()
         If Viewmenu_Fixtoolbars.Checked Then
@@ -216,8 +218,8 @@ Public Class MainWindow
         FixToolbars()
     End Sub
     Private Sub ShowStatbar()
-        Statbar.Visible = Viewmenu_Stat.Checked
         My.Settings.StatbarVisible = Viewmenu_Stat.Checked
+        Statbar.Visible = Viewmenu_Stat.Checked
     End Sub
     Private Sub ShowStatbarOnEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Viewmenu_Stat.Click
         ShowStatbar()
@@ -237,7 +239,7 @@ Public Class MainWindow
     Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Exit.Click
         Dim dlgsave As DialogResult
         ' Yes always asks for a new file name, unlike SaveOn on close. Cancel returns without
-        ' exiting.
+        ' exiting. The answer stands, so closing the window does not ask again.
         If AccessControl.ChkEdited() Then
             dlgsave = Common.FileSaveQuestion()
             Select Case dlgsave
@@ -247,6 +249,7 @@ Public Class MainWindow
                     Exit Sub
             End Select
         End If
+        EditControl1.EditBox.Modified = False
         Application.Exit()
     End Sub
 

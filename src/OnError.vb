@@ -36,8 +36,13 @@ Public Module OnError
             End If
 
             ' Application.Exit returns to the caller, so code after the ErrorDialog call still
-            ' runs before the forms close.
-            Application.Exit()
+            ' runs before the forms close. Under Mono an exit inside a modal dialog (URLから開く,
+            ' FTPアップロード) ends only the dialog's loop, so there it waits for the main window's.
+            If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal) Then
+                MainWindow.BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
+            Else
+                Application.Exit()
+            End If
             Exit Sub
         Catch ex As Exception
             MessageBox.Show("エラー処理に失敗しました",

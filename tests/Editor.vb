@@ -28,10 +28,22 @@ Module Editor
         Application.DoEvents()
     End Sub
 
-    Public Function TempFile(ByVal name As String) As String
+    ''' <summary>
+    ''' Leaves text in the editor as typing does: not yet saved.
+    ''' </summary>
+    Public Sub TypeText(ByVal text As String)
+        Win.EditControl1.EditBox.Text = text
+        Win.EditControl1.EditBox.Modified = True
+    End Sub
+
+    ''' <summary>
+    ''' A path in the tests' temporary folder, written with text when text is given.
+    ''' </summary>
+    Public Function TempFile(ByVal name As String, Optional ByVal text As String = Nothing) As String
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "mlpad-tests")
         IO.Directory.CreateDirectory(dir)
-        Return IO.Path.Combine(dir, name)
+        TempFile = IO.Path.Combine(dir, name)
+        If text IsNot Nothing Then IO.File.WriteAllText(TempFile, text)
     End Function
 
     Public Function FreePort() As Integer

@@ -18,8 +18,7 @@ Public Class FileTests
     Public Sub SavingWritesCrLfAndMarksTheTextAsSaved()
         Fresh()
         Dim path = TempFile("saved.ini")
-        Win.EditControl1.EditBox.Text = "a" & vbLf & "b"
-        Win.EditControl1.EditBox.Modified = True
+        TypeText("a" & vbLf & "b")
 
         FileAccess.FileSave(path, Win.EditControl1.EditBox.Text)
 
@@ -33,13 +32,54 @@ Public Class FileTests
     <Fact>
     Public Sub DroppedFileOpens()
         Fresh()
-        Dim path = TempFile("dropped.txt")
-        IO.File.WriteAllText(path, "dropped text")
+        Dim path = TempFile("dropped.txt", "dropped text")
 
         Raise(Win.EditControl1.EditBox, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {path}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
 
         Assert.Equal("dropped text", Win.EditControl1.EditBox.Text)
         Assert.Empty(Dialogs.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub NewAfterAnOpenGivesAnEmptyUntitledDocument()
+        Fresh()
+        Dim path = TempFile("opened.txt", "opened text")
+        FileAccess.FileOpen(path)
+
+        Win.Filemenu_New.PerformClick()
+
+        Assert.Equal("", Win.EditControl1.EditBox.Text)
+        Assert.Equal("", Common.ActiveFile)
+        Assert.Equal("無題 - Markup Lunguage Writer", Win.Text)
+        Assert.Empty(Dialogs.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub CancelAtTheSaveQuestionKeepsTheEditsAndTheFile()
+        Fresh(DialogResult.Cancel)
+        Dim path = TempFile("other.txt", "other text")
+        TypeText("my edits")
+
+        FileAccess.FileOpen(path)
+
+        Assert.Equal({"ファイルの変更を保存しますか？"}, Dialogs.Shown)
+        Assert.Equal("my edits", Win.EditControl1.EditBox.Text)
+        Assert.Equal("", Common.ActiveFile)
+    End Sub
+
+    <Fact>
+    Public Sub AnOpenAfterNoLeavesNothingToSave()
+        Fresh(DialogResult.No)
+        Dim first = TempFile("first.txt", "first")
+        Dim second = TempFile("second.txt", "second")
+        TypeText("my edits")
+
+        FileAccess.FileOpen(first)
+        FileAccess.FileOpen(second)
+
+        Assert.Single(Dialogs.Shown)
+        Assert.Equal("second", Win.EditControl1.EditBox.Text)
+        Assert.False(AccessControl.ChkEdited())
     End Sub
 
     <Theory>

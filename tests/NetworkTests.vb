@@ -39,6 +39,38 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
+    Public Sub ChoosingToExitAfterAFailedUrlOpenEndsTheMainLoop()
+        Fresh(DialogResult.No)
+        Settings.OnErrorWaitExiting = True
+        Dim started As New MainWindow()
+        ' A loop that no quit reaches any more is left by an exception out of Application.Run.
+        Dim watchdog As New Timer With {.Interval = 10000}
+        AddHandler watchdog.Tick, Sub()
+                                      watchdog.Stop()
+                                      Throw New TimeoutException("the main loop did not end")
+                                  End Sub
+        ' The click comes from a message of the dialog's own loop, as a user's would.
+        AddHandler started.Shown, Sub() started.BeginInvoke(New MethodInvoker(
+            Sub()
+                Dim dialog As New InetDL()
+                dialog.TextBox1.Text = "http://127.0.0.1:" & FreePort() & "/none.html"
+                Dim clicked = False
+                AddHandler dialog.Paint, Sub()
+                                             If clicked Then Exit Sub
+                                             clicked = True
+                                             dialog.OK_Button.PerformClick()
+                                         End Sub
+                watchdog.Start()
+                dialog.ShowDialog()
+            End Sub))
+
+        Application.Run(started)
+        watchdog.Stop()
+
+        Assert.Contains("緊急にファイルを保存するため、アプリケーションの実行を続けますか？", Dialogs.Shown)
+    End Sub
+
+    <Fact>
     Public Sub FtpUploadSendsTheTextOnlyWhileTheOptionIsOn()
         Fresh()
         Dim root = IO.Path.Combine(IO.Path.GetTempPath(), "mlpad-ftp-" & Guid.NewGuid().ToString("N"))

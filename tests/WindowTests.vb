@@ -38,6 +38,51 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub ViewSettingsSavedOffStartUncheckedAndOneClickShowsTheBar()
+        Fresh()
+        Settings.ToolbarNomalVisible = False
+        Settings.StatbarVisible = False
+        Settings.FixToolbar = False
+        Settings.OnErrorWaitExiting = False
+        Dim started As New MainWindow()
+        Try
+            started.Show()
+            Application.DoEvents()
+            Assert.False(started.Viewmenu_Toolbar.Checked)
+            Assert.False(started.Viewmenu_Stat.Checked)
+            Assert.Equal(ToolStripGripStyle.Visible, started.Toolbar_Nomal.GripStyle)
+
+            started.Viewmenu_Toolbar.PerformClick()
+            started.Viewmenu_Stat.PerformClick()
+            started.エラー発生時の緊急終了を猶予するToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+
+            Assert.True(started.Toolbar_Nomal.Visible)
+            Assert.True(Settings.ToolbarNomalVisible)
+            Assert.True(started.Statbar.Visible)
+            Assert.True(Settings.StatbarVisible)
+            Assert.True(Settings.OnErrorWaitExiting)
+        Finally
+            started.Close()
+            Settings.ToolbarNomalVisible = True
+            Settings.StatbarVisible = True
+            Settings.OnErrorWaitExiting = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksTheSaveQuestionOnce()
+        Fresh(DialogResult.No)
+        Dim main = Win
+        TypeText("my edits")
+        main.BeginInvoke(New MethodInvoker(AddressOf main.Menu_Exit.PerformClick))
+
+        Application.Run(main)
+
+        Assert.Equal({"ファイルの変更を保存しますか？"}, Dialogs.Shown)
+    End Sub
+
+    <Fact>
     Public Sub ApplyKeepsValuesThroughALaterCancel()
         Fresh()
         Settings.StatbarVisible = True
