@@ -187,7 +187,6 @@ Module FileAccess
         ' save the current edits.
         If Not SetNewFile() Then Exit Sub
         MainWindow.EditControl1.EditBox.Text = ftext
-        MainWindow.EditControl1.EditBox.Modified = False
         ' FileSave writes with Encoding.Default, not with this value.
         ActiveEncode = enc
 

@@ -73,11 +73,10 @@ Public Class WindowTests
     <Fact>
     Public Sub ExitAsksTheSaveQuestionOnce()
         Fresh(DialogResult.No)
-        Dim main = Win
         TypeText("my edits")
-        main.BeginInvoke(New MethodInvoker(AddressOf main.Menu_Exit.PerformClick))
+        Win.BeginInvoke(New MethodInvoker(AddressOf Win.Menu_Exit.PerformClick))
 
-        Application.Run(main)
+        Application.Run(Win)
 
         Assert.Equal({"ファイルの変更を保存しますか？"}, Dialogs.Shown)
     End Sub
