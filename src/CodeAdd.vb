@@ -51,10 +51,11 @@ Public Class CodeAdd
                         Case "textcolor"
                             ' Cancelling the prompt returns an empty string, so the tag is still
                             ' inserted with an empty colour value.
-                            .Insert(Regex.Replace("<font color=""%COLOR"">%TEXT</font>", "%COLOR", InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF")), True, EDIT_MASK_DEFAULT)
+                            .Insert(Regex.Replace("<font color=""%COLOR"">%TEXT</font>", "%COLOR", InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
                         Case "link"
-                            ' Cancelling here likewise inserts the link with an empty href.
-                            .Insert(Regex.Replace("<a href=""%URL"">%TEXT</a>", "%URL", InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "")), True, EDIT_MASK_DEFAULT)
+                            ' Cancelling here likewise inserts the link with an empty href. As in Insert, a
+                            ' "$" typed here is doubled so that it goes in literally.
+                            .Insert(Regex.Replace("<a href=""%URL"">%TEXT</a>", "%URL", InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
                     End Select
                 End With
 
@@ -143,6 +144,7 @@ Public Class CodeAdd
                     Me.Label_tagName.Text = "外部ファイル制御"
                     .Text = "リンクや画像などの外部ファイル制御を行うタグです。"
                 Case "link"
+                    Me.Label_tagName.Text = "<A href>"
                     .Text = "他のHTML文章へのリンクを行います。"
             End Select
         End With

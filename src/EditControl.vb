@@ -85,7 +85,8 @@ Public Class EditControl
 
         If PrmtrSW Then
             ' Without PrmtrSW the template goes in as-is, including any %TEXT.
-            buff = System.Text.RegularExpressions.Regex.Replace(TextVase, Mask, binder)
+            ' "$" in the selection is doubled, so the selection goes in literally.
+            buff = System.Text.RegularExpressions.Regex.Replace(TextVase, Mask, binder.Replace("$", "$$"))
         End If
 
         EditBox.SelectedText = buff

@@ -11,8 +11,9 @@ Module FileAccess
     Public ActiveEncode As Encoding = Encoding.GetEncoding("shift-jis")
 
     ''' <summary>
-    ''' Asks first only when there are unsaved edits. Cancel leaves the text and ActiveFile
-    ''' untouched and gives False. No discards the edits without saving.
+    ''' Asks first only when there are unsaved edits. Cancel, or Yes with a save that is cancelled
+    ''' or fails, leaves the text and ActiveFile untouched and gives False. No discards the edits
+    ''' without saving.
     ''' </summary>
     Public Function SetNewFile() As Boolean
         If (ChkEdited()) Then
@@ -22,6 +23,8 @@ Module FileAccess
             End If
             If (ans = DialogResult.Yes) Then
                 SaveOn()
+                ' A cancelled or failed save leaves the edits marked; they stay as Cancel keeps them.
+                If (ChkEdited()) Then Return False
             End If
         End If
 

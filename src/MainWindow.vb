@@ -52,8 +52,9 @@ Public Class MainWindow
     End Sub
     Private Sub MainWindow_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' This runs on every resize, so the last size is what persists. The designer's size,
-        ' set before the window is shown, would overwrite the saved size before LoadProfile.
-        If Me.Visible Then My.Settings.WindowSize = Me.Size
+        ' set before the window is shown, would overwrite the saved size before LoadProfile, and
+        ' a minimized window's size is no size to restore.
+        If Me.Visible AndAlso Me.WindowState <> FormWindowState.Minimized Then My.Settings.WindowSize = Me.Size
     End Sub
 
     Private Sub Networkmenu_UpFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Networkmenu_UpFTP.Click
@@ -101,12 +102,14 @@ Public Class MainWindow
 
     Private Sub Me_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim dlgsave As DialogResult
-        ' Yes saves through SaveOn and Cancel keeps the window open. No closes without saving.
+        ' Yes saves through SaveOn, and a cancelled or failed save keeps the window open as Cancel
+        ' does. No closes without saving.
         If AccessControl.ChkEdited Then
             dlgsave = Common.FileSaveQuestion
             Select Case dlgsave
                 Case DialogResult.Yes
                     FileAccess.SaveOn()
+                    e.Cancel = AccessControl.ChkEdited
                 Case DialogResult.Cancel
                     e.Cancel = True
             End Select
@@ -238,13 +241,15 @@ Public Class MainWindow
 
     Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Exit.Click
         Dim dlgsave As DialogResult
-        ' Yes always asks for a new file name, unlike SaveOn on close. Cancel returns without
-        ' exiting. The answer stands, so closing the window does not ask again.
+        ' Yes always asks for a new file name, unlike SaveOn on close. Cancel, or a cancelled or
+        ' failed save, returns without exiting. The answer stands, so closing the window does not
+        ' ask again.
         If AccessControl.ChkEdited() Then
             dlgsave = Common.FileSaveQuestion()
             Select Case dlgsave
                 Case DialogResult.Yes
                     FileAccess.FileSave(FileAccess.FileSaveDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"), AccessControl.EditingText())
+                    If AccessControl.ChkEdited() Then Exit Sub
                 Case DialogResult.Cancel
                     Exit Sub
             End Select

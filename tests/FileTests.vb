@@ -68,6 +68,19 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheSaveDialogAfterYesKeepsTheEdits()
+        Fresh(DialogResult.Yes)
+        Dim path = TempFile("other.txt", "other text")
+        TypeText("my edits")
+
+        FileAccess.FileOpen(path)
+
+        Assert.Equal("my edits", Win.EditControl1.EditBox.Text)
+        Assert.True(AccessControl.ChkEdited())
+        Assert.Equal("", Common.ActiveFile)
+    End Sub
+
+    <Fact>
     Public Sub AnOpenAfterNoLeavesNothingToSave()
         Fresh(DialogResult.No)
         Dim first = TempFile("first.txt", "first")

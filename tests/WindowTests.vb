@@ -82,6 +82,22 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheSaveDialogAtExitOrCloseKeepsTheWindowAndTheEdits()
+        Fresh(DialogResult.Yes)
+        Dim shown = Win
+        TypeText("my edits")
+
+        shown.Menu_Exit.PerformClick()
+        shown.Close()
+        Application.DoEvents()
+
+        Assert.Equal(2, Dialogs.Shown.Count)
+        Assert.True(shown.Visible)
+        Assert.Equal("my edits", shown.EditControl1.EditBox.Text)
+        Assert.True(AccessControl.ChkEdited())
+    End Sub
+
+    <Fact>
     Public Sub ApplyKeepsValuesThroughALaterCancel()
         Fresh()
         Settings.StatbarVisible = True
