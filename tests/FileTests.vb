@@ -54,27 +54,17 @@ Public Class FileTests
         Assert.Empty(Dialogs.Shown)
     End Sub
 
-    <Fact>
-    Public Sub CancelAtTheSaveQuestionKeepsTheEditsAndTheFile()
-        Fresh(DialogResult.Cancel)
+    <Theory>
+    <InlineData(DialogResult.Cancel)>
+    <InlineData(DialogResult.Yes)>
+    Public Sub CancelAtTheSaveQuestionOrInTheSaveDialogKeepsTheEditsAndTheFile(ByVal answer As DialogResult)
+        Fresh(answer)
         Dim path = TempFile("other.txt", "other text")
         TypeText("my edits")
 
         FileAccess.FileOpen(path)
 
         Assert.Equal({"ファイルの変更を保存しますか？"}, Dialogs.Shown)
-        Assert.Equal("my edits", Win.EditControl1.EditBox.Text)
-        Assert.Equal("", Common.ActiveFile)
-    End Sub
-
-    <Fact>
-    Public Sub CancellingTheSaveDialogAfterYesKeepsTheEdits()
-        Fresh(DialogResult.Yes)
-        Dim path = TempFile("other.txt", "other text")
-        TypeText("my edits")
-
-        FileAccess.FileOpen(path)
-
         Assert.Equal("my edits", Win.EditControl1.EditBox.Text)
         Assert.True(AccessControl.ChkEdited())
         Assert.Equal("", Common.ActiveFile)
