@@ -4,7 +4,7 @@ Public Class CodeAdd
     ''' <summary>
     ''' Focus goes to the tree so Enter and the arrow keys work at once.
     ''' </summary>
-    Public Sub ShowOnSpenit()
+    Public Sub ShowSnippets()
         MainWindow.SplitContainer.Panel2Collapsed = False
         Me.TreeView1.Focus()
     End Sub
@@ -18,7 +18,7 @@ Public Class CodeAdd
         MainWindow.EditControl1.Focus()
     End Sub
 
-    Private Sub TreeView1_KeyDown()
+    Private Sub InsertSelectedNode()
         ' If no node is selected, or there is no node after the last one, the exception is
         ' swallowed and the key does nothing.
         Try
@@ -78,7 +78,7 @@ Public Class CodeAdd
         ' parent form never receives it.
         If Me.TreeView1.Focused = True AndAlso (keyData And Keys.KeyCode) = Keys.Enter Then
             If TreeView1.Focused Then
-                Me.TreeView1_KeyDown()
+                Me.InsertSelectedNode()
             ElseIf Me.Button1.Focused Then
                 Me.Button1_Click(Nothing, Nothing)
             End If
@@ -93,7 +93,7 @@ Public Class CodeAdd
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.TreeView1_KeyDown()
+        Me.InsertSelectedNode()
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect

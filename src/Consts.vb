@@ -52,7 +52,7 @@ Module Consts
     ''' 現在時刻をフォーマット後取得します。
     ''' </summary>
     ''' <returns>時刻文字列</returns>
-    Public Function Gettime() As String
+    Public Function GetTime() As String
         Dim wtmp As String
         ' Time comes before the date, each in the current culture's short format.
         wtmp = Date.Now.ToShortTimeString & " " & Date.Today.ToShortDateString
@@ -61,7 +61,7 @@ Module Consts
     End Function
 
 
-    Public Sub null()
+    Public Sub Null()
     End Sub
 
     ''' <summary>

@@ -48,8 +48,8 @@ Public Class EditControl
 
     '----------------------------------------------
     '挿入カテゴリー
-    Public Sub SpenitShow(Optional ByVal sender As Object = Nothing, Optional ByVal e As System.EventArgs = Nothing) Handles コードの挿入SToolStripMenuItem.Click
-        MainWindow.CodeAdd1.ShowOnSpenit()
+    Public Sub ShowSnippets(Optional ByVal sender As Object = Nothing, Optional ByVal e As System.EventArgs = Nothing) Handles コードの挿入SToolStripMenuItem.Click
+        MainWindow.CodeAdd1.ShowSnippets()
     End Sub
 
     '----------------------------------------------
@@ -75,18 +75,18 @@ Public Class EditControl
         EditBox.SelectAll()
     End Sub
     ''' <summary>
-    ''' Replaces the selection with TextVase. With PrmtrSW, every Mask match takes the old
+    ''' Replaces the selection with TextBase. With PrmtrSW, every Mask match takes the old
     ''' selection, e.g. "&lt;b&gt;%TEXT&lt;/b&gt;" with "abc" selected gives
     ''' "&lt;b&gt;abc&lt;/b&gt;", and with no selection gives "&lt;b&gt;&lt;/b&gt;".
     ''' </summary>
-    Public Sub Insert(ByVal TextVase As String, Optional ByVal PrmtrSW As Boolean = False, Optional ByVal Mask As String = "%TEXT")
-        Dim binder As String = EditBox.SelectedText
-        Dim buff = TextVase
+    Public Sub Insert(ByVal TextBase As String, Optional ByVal PrmtrSW As Boolean = False, Optional ByVal Mask As String = "%TEXT")
+        Dim selection As String = EditBox.SelectedText
+        Dim buff = TextBase
 
         If PrmtrSW Then
             ' Without PrmtrSW the template goes in as-is, including any %TEXT.
             ' "$" in the selection is doubled, so the selection goes in literally.
-            buff = System.Text.RegularExpressions.Regex.Replace(TextVase, Mask, binder.Replace("$", "$$"))
+            buff = System.Text.RegularExpressions.Regex.Replace(TextBase, Mask, selection.Replace("$", "$$"))
         End If
 
         EditBox.SelectedText = buff
@@ -144,7 +144,7 @@ Public Class EditControl
 
         If e.KeyData = Keys.F5 Then
             ' PrmtrSW is False, so the returned text replaces the selection unchanged.
-            Call Insert(Consts.Gettime())
+            Call Insert(Consts.GetTime())
         End If
 
     End Sub
@@ -209,7 +209,7 @@ Public Class EditControl
 
     'HTML multimedia
     Private Sub HTMLテンプレートTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Insert(HTML.HTML_PageVase, True)
+        Insert(HTML.HTML_PageBase, True)
     End Sub
     Private Sub コメントアウトCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Insert(HTML.HTML_Commentout, True)
@@ -218,7 +218,7 @@ Public Class EditControl
         Insert(HTML.HTML_TitleName, True)
     End Sub
     Private Sub 太字BToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Insert(HTML.HTML_TEXT_BOID, True)
+        Insert(HTML.HTML_TEXT_BOLD, True)
     End Sub
     Private Sub イタリックToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Insert(HTML.HTML_TEXT_ITALIC, True)
@@ -252,7 +252,7 @@ Public Class EditControl
     End Sub
 
     'eventドラッグ
-    Private Sub _DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditBox.DragEnter
+    Private Sub EditBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditBox.DragEnter
         'コントロール内にドラッグされたとき実行される
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             'ドラッグされたデータがファイルの場合、コピーとする
@@ -263,14 +263,14 @@ Public Class EditControl
         End If
     End Sub
     'ドラッグアンドドロップされたとき
-    Private Sub _DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditBox.DragDrop
+    Private Sub EditBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditBox.DragDrop
 
         'ドロップされたすべてのファイル名を取得する
         Dim fileName As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop, True), String())
 
 
         ' All dropped paths are passed in one call, in the order the drop supplied them.
-        Call FileAccess.fileOpenMulti(fileName)
+        Call FileAccess.FileOpenMulti(fileName)
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 Module ExternalTools
-    Public liststr As New List(Of String)
+    Public ToolNames As New List(Of String)
     Sub RunFromClipboard(c As String)
         Select Case c
             'XML Viewer
@@ -12,11 +12,11 @@ Module ExternalTools
                 End With
                 viewer.Start()
             Case Else
-                ' Only tool names registered in liststr are launched; any other name just shows a
+                ' Only tool names registered in ToolNames are launched; any other name just shows a
                 ' message.
-                If liststr.Contains(c) Then
-                    Dim xkl As New Process
-                    With xkl.StartInfo
+                If ToolNames.Contains(c) Then
+                    Dim tool As New Process
+                    With tool.StartInfo
                         .FileName = AppDomain.CurrentDomain.BaseDirectory & "\Tools\" & c
                         .CreateNoWindow = True
                         .WindowStyle = ProcessWindowStyle.Hidden
@@ -24,12 +24,12 @@ Module ExternalTools
                         .RedirectStandardInput = True
 
                     End With
-                    xkl.Start()
+                    tool.Start()
                     ' The editor text goes to the tool's standard input, and closing the stream
                     ' marks the end of input.
-                    xkl.StandardInput.Write(MainWindow.EditControl1.EditBox.Text)
-                    xkl.StandardInput.Flush()
-                    xkl.StandardInput.Close()
+                    tool.StandardInput.Write(MainWindow.EditControl1.EditBox.Text)
+                    tool.StandardInput.Flush()
+                    tool.StandardInput.Close()
 
                 Else
                     MsgBox("External Command not specified")

@@ -206,13 +206,13 @@ Module FileAccess
             If (Filepath = Nothing) Then
                 Exit Sub
             End If
-            Dim exec As New StreamWriter(Filepath, False, Encoding.Default)
+            Dim writer As New StreamWriter(Filepath, False, Encoding.Default)
             ' LF and CRLF both become CRLF; a lone CR is left as is. Example: "a" LF "b" CRLF "c"
             ' becomes "a" CRLF "b" CRLF "c".
             Dim sencode As String = Regex.Replace(Contents, "\r?\n", vbCrLf)
 
-            exec.Write(sencode)
-            exec.Close()
+            writer.Write(sencode)
+            writer.Close()
             SetActiveFile(Filepath)
             MainWindow.EditControl1.EditBox.Modified = False
         Catch ex As Exception
@@ -224,7 +224,7 @@ Module FileAccess
     ''' <summary>
     ''' Only the first path is opened; the rest are ignored.
     ''' </summary>
-    Public Sub fileOpenMulti(ByVal Files() As String)
+    Public Sub FileOpenMulti(ByVal Files() As String)
 
         FileOpen(Files(0))
 
@@ -234,15 +234,15 @@ Module FileAccess
     ''' Case-insensitive: .htm and .html give 1, .ini gives 2, and anything else, including no
     ''' extension, gives 0.
     ''' </summary>
-    Public Sub ChangeTypeEdit(ByVal Kak As String)
-        Dim newidp As String = Kak.ToLower
+    Public Sub ChangeTypeEdit(ByVal Extension As String)
+        Dim ext As String = Extension.ToLower
         Dim typsel As Byte
 
-        If (newidp = ".htm") Then
+        If (ext = ".htm") Then
             typsel = 1
-        ElseIf (newidp = ".html") Then
+        ElseIf (ext = ".html") Then
             typsel = 1
-        ElseIf (newidp = ".ini") Then
+        ElseIf (ext = ".ini") Then
             typsel = 2
         Else
             typsel = 0

@@ -3,7 +3,7 @@ Module HTML
     ''' The only %TEXT sits inside body, so Insert with PrmtrSW True puts the current selection
     ''' there.
     ''' </summary>
-    Public Const HTML_PageVase = "<html>" & vbCrLf &
+    Public Const HTML_PageBase = "<html>" & vbCrLf &
             vbTab & "<head>" & vbCrLf &
             vbTab & vbCrLf &
             vbTab & vbCrLf &
@@ -22,7 +22,7 @@ Module HTML
     ''' </summary>
     Public Const HTML_Commentout = "<!-- %TEXT //-->"
     Public Const HTML_TitleName = "<title>%TEXT</title>"
-    Public Const HTML_TEXT_BOID = "<b>%TEXT</b>"
+    Public Const HTML_TEXT_BOLD = "<b>%TEXT</b>"
     Public Const HTML_TEXT_ITALIC = "<i>%TEXT</i>"
     Public Const HTML_TEXT_STRONG = "<strong>%TEXT</strong>"
     Public Const HTML_TEXT_COLOR = "<font color=""%COLOR"">%TEXT</font>"

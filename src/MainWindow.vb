@@ -259,10 +259,10 @@ Public Class MainWindow
     End Sub
 
     Private Sub Editmenu_Dateandtime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Editmenu_Dateandtime.Click
-        EditControl1.Insert(Consts.Gettime(), False, "%TEXT")
+        EditControl1.Insert(Consts.GetTime(), False, "%TEXT")
     End Sub
     Private Sub Editmenu_Insert_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Editmenu_Insert.Click
-        EditControl1.SpenitShow(Nothing, Nothing)
+        EditControl1.ShowSnippets(Nothing, Nothing)
     End Sub
 #End Region
 
@@ -279,7 +279,7 @@ Public Class MainWindow
             My.Settings.OnErrorWaitExiting = .Checked
         End With
     End Sub
-    Private Sub ListBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditControl1.DragEnter
+    Private Sub EditControl1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditControl1.DragEnter
         'ドラッグされているデータがファイルか調べる
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             'ファイルの場合はコピーとする
@@ -289,7 +289,7 @@ Public Class MainWindow
         End If
     End Sub
 
-    Private Sub ListBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditControl1.DragDrop
+    Private Sub EditControl1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EditControl1.DragDrop
         'ドロップされたすべてのファイル名を取得する
         Dim fileName As String() = CType(e.Data.GetData(DataFormats.FileDrop, False), String())
         FileAccess.FileOpenMulti(fileName)

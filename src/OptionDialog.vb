@@ -9,7 +9,7 @@ Public Class OptionDialog
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         ' The check boxes write to My.Settings as soon as they change, so this restores the values
         ' taken at load; otherwise cancelled edits would stay in effect.
-        BeforeChgOptions.Reverce()
+        BeforeChgOptions.Revert()
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -25,7 +25,7 @@ Public Class OptionDialog
     End Sub
 
     ''' <summary>
-    ''' This is a Structure, so Load and Reverce must act on this field; a copy would hold its own
+    ''' This is a Structure, so Load and Revert must act on this field; a copy would hold its own
     ''' snapshot.
     ''' </summary>
     Private BeforeChgOptions As New BeforeChangeOptions
@@ -49,7 +49,7 @@ Public Class OptionDialog
             BrTagOnEnter = My.Settings.BrTagOnEnter
         End Sub
 
-        Public Sub Reverce()
+        Public Sub Revert()
             My.Settings.SaveSettingsOnExit = SaveSettingsOnExit
             My.Settings.EnableInternetAccess = EnableInternetAccess
             My.Settings.EnableFTPEdit = EnableFTPEdit

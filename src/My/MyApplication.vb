@@ -7,7 +7,7 @@ Namespace My
             Dim tools As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tools")
             If IO.Directory.Exists(tools) Then
                 For Each tool As String In IO.Directory.GetFiles(tools)
-                    ExternalTools.liststr.Add(IO.Path.GetFileName(tool))
+                    ExternalTools.ToolNames.Add(IO.Path.GetFileName(tool))
                 Next
             End If
         End Sub
