@@ -123,7 +123,7 @@ Public Class EditControl
 
         If (e.Modifiers And Keys.Control) = Keys.Control And e.KeyCode = Keys.O Then
             '選択したファイルを操作領域に開く
-            FileAccess.FileOpen(CStr(FileAccess.FileOpenDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*")))
+            FileAccess.FileOpen(FileAccess.FileOpenDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"))
         End If
 
         If (e.Modifiers And Keys.Control) = Keys.Control And e.KeyCode = Keys.S Then

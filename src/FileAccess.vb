@@ -51,7 +51,7 @@ Module FileAccess
     Public Function FileOpenDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
                                                                    "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
                                                                    "構成ファイル(*.ini)|*.ini|" + _
-                                                                   "すべてのファイル(*.*)|*.*")
+                                                                   "すべてのファイル(*.*)|*.*") As String
 
         Dim OpenFile As New System.Windows.Forms.OpenFileDialog()
 
@@ -87,7 +87,7 @@ Module FileAccess
     Public Function FileSaveDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
                                                                    "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
                                                                    "構成ファイル(*.ini)|*.ini|" + _
-                                                                   "すべてのファイル(*.*)|*.*")
+                                                                   "すべてのファイル(*.*)|*.*") As String
 
 
         Dim SaveFile As New System.Windows.Forms.SaveFileDialog()
@@ -148,11 +148,10 @@ Module FileAccess
 
                 ' Nothing means the detector could not decide, and the framework then reads the
                 ' file with its default encoding.
-                Dim objenc As Object = CharFunc.GetCode(getbytes)
-                Dim enc As Encoding = objenc
+                Dim enc As Encoding = CharFunc.GetCode(getbytes)
 
                 Dim ftext As String = ""
-                If (objenc IsNot Nothing) Then
+                If (enc IsNot Nothing) Then
                     ftext = enc.GetString(getbytes)
                 Else
                     ftext = My.Computer.FileSystem.ReadAllText(Filepath)

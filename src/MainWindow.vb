@@ -101,12 +101,10 @@ Public Class MainWindow
 #Region "編集"
 
     Private Sub Me_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim dlgsave As DialogResult
         ' Yes saves through SaveOn, and a cancelled or failed save keeps the window open as Cancel
         ' does. No closes without saving.
         If AccessControl.ChkEdited Then
-            dlgsave = Common.FileSaveQuestion
-            Select Case dlgsave
+            Select Case Common.FileSaveQuestion()
                 Case DialogResult.Yes
                     FileAccess.SaveOn()
                     e.Cancel = AccessControl.ChkEdited
@@ -240,13 +238,11 @@ Public Class MainWindow
     End Sub
 
     Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Exit.Click
-        Dim dlgsave As DialogResult
         ' Yes always asks for a new file name, unlike SaveOn on close. Cancel, or a cancelled or
         ' failed save, returns without exiting. The answer stands, so closing the window does not
         ' ask again.
         If AccessControl.ChkEdited() Then
-            dlgsave = Common.FileSaveQuestion()
-            Select Case dlgsave
+            Select Case Common.FileSaveQuestion()
                 Case DialogResult.Yes
                     FileAccess.FileSave(FileAccess.FileSaveDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"), AccessControl.EditingText())
                     If AccessControl.ChkEdited() Then Exit Sub
