@@ -31,31 +31,31 @@ Public Class CodeAdd
                     ' still closes the panel.
                     Select Case TreeView1.SelectedNode.Name.ToLower
                         Case "html"
-                            .Insert("<html>" & vbCrLf & vbTab & "<head>" & vbCrLf & vbTab & vbCrLf & vbTab & vbCrLf & vbTab & vbCrLf & vbTab & "</head>" & vbCrLf & vbTab & "<body>" & vbCrLf & vbTab & vbTab & "%TEXT" & vbCrLf & vbTab & vbTab & vbCrLf & vbTab & vbTab & vbCrLf & vbTab & vbTab & vbCrLf & vbTab & "</body>" & vbCrLf & "</html>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_PageBase, True, EDIT_MASK_DEFAULT)
                         Case "title"
-                            .Insert("<title>%TEXT</title>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_TitleName, True, EDIT_MASK_DEFAULT)
                         Case "comments"
-                            .Insert("<!-- %TEXT //-->", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_Commentout, True, EDIT_MASK_DEFAULT)
                         Case "left"
-                            .Insert("<div align =""left"">%TEXT</div>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_LAYOUT_DIV_LEFT, True, EDIT_MASK_DEFAULT)
                         Case "center"
-                            .Insert("<div align =""center"">%TEXT</div>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_LAYOUT_DIV_CENTER, True, EDIT_MASK_DEFAULT)
                         Case "right"
-                            .Insert("<div align =""right"">%TEXT</div>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_LAYOUT_DIV_RIGHT, True, EDIT_MASK_DEFAULT)
                         Case "bold"
-                            .Insert("<b>%TEXT</b>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_TEXT_BOLD, True, EDIT_MASK_DEFAULT)
                         Case "italic"
-                            .Insert("<i>%TEXT</i>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_TEXT_ITALIC, True, EDIT_MASK_DEFAULT)
                         Case "strong"
-                            .Insert("<strong>%TEXT</strong>", True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_TEXT_STRONG, True, EDIT_MASK_DEFAULT)
                         Case "textcolor"
                             ' Cancelling the prompt returns an empty string, so the tag is still
                             ' inserted with an empty colour value.
-                            .Insert(Regex.Replace("<font color=""%COLOR"">%TEXT</font>", "%COLOR", InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
+                            .Insert(Regex.Replace(HTML_TEXT_COLOR, HTML_TEXT_COLOR_MASK, InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
                         Case "link"
                             ' Cancelling here likewise inserts the link with an empty href. As in Insert, a
                             ' "$" typed here is doubled so that it goes in literally.
-                            .Insert(Regex.Replace("<a href=""%URL"">%TEXT</a>", "%URL", InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
+                            .Insert(Regex.Replace(HTML_FILE_LINK, HTML_FILE_LINK_MASK, InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
                     End Select
                 End With
 

@@ -79,7 +79,7 @@ Public Class EditControl
     ''' selection, e.g. "&lt;b&gt;%TEXT&lt;/b&gt;" with "abc" selected gives
     ''' "&lt;b&gt;abc&lt;/b&gt;", and with no selection gives "&lt;b&gt;&lt;/b&gt;".
     ''' </summary>
-    Public Sub Insert(ByVal TextBase As String, Optional ByVal PrmtrSW As Boolean = False, Optional ByVal Mask As String = "%TEXT")
+    Public Sub Insert(ByVal TextBase As String, Optional ByVal PrmtrSW As Boolean = False, Optional ByVal Mask As String = EDIT_MASK_DEFAULT)
         Dim selection As String = EditBox.SelectedText
         Dim buff = TextBase
 
@@ -123,7 +123,7 @@ Public Class EditControl
 
         If (e.Modifiers And Keys.Control) = Keys.Control And e.KeyCode = Keys.O Then
             '選択したファイルを操作領域に開く
-            FileAccess.FileOpen(FileAccess.FileOpenDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"))
+            FileAccess.FileOpen(FileAccess.FileOpenDialog(DIALOG_FILEOPEN_FILTER_DEF))
         End If
 
         If (e.Modifiers And Keys.Control) = Keys.Control And e.KeyCode = Keys.S Then
@@ -158,7 +158,7 @@ Public Class EditControl
             If (e.Modifiers And Keys.Shift) <> Keys.Shift Then
                 ' The selection is kept after "<br>". The key is not marked handled, so the
                 ' newline is still typed after it.
-                Call Insert("<br>%TEXT", True) '置きかえない
+                Call Insert(EDIT_ADDTAG_BR, True) '置きかえない
             End If
         End If
     End Sub
@@ -172,9 +172,9 @@ Public Class EditControl
         ' Only index 1 gets the HTML Enter handling; other indexes add nothing.
         Select Case MainWindow.Toolbar_Contenttype.SelectedIndex
 
-            Case 1
+            Case CONTENTTYPE_HTML
                 Call EditControlOnHtml(sender, e)
-            Case 2
+            Case CONTENTTYPE_INIF
 
         End Select
 

@@ -48,10 +48,7 @@ Module FileAccess
         End If
     End Sub
 
-    Public Function FileOpenDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
-                                                                   "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
-                                                                   "構成ファイル(*.ini)|*.ini|" + _
-                                                                   "すべてのファイル(*.*)|*.*") As String
+    Public Function FileOpenDialog(Optional ByVal Mask As String = DIALOG_FILEOPEN_FILTER_DEF) As String
 
         Dim OpenFile As New System.Windows.Forms.OpenFileDialog()
 
@@ -84,10 +81,7 @@ Module FileAccess
         End If
     End Function
 
-    Public Function FileSaveDialog(Optional ByVal Mask As String = "テキストファイル(*.txt)|*.txt|" + _
-                                                                   "HTMLファイル(*.html;*.htm)|*.html;*.htm|" + _
-                                                                   "構成ファイル(*.ini)|*.ini|" + _
-                                                                   "すべてのファイル(*.*)|*.*") As String
+    Public Function FileSaveDialog(Optional ByVal Mask As String = DIALOG_FILEOPEN_FILTER_DEF) As String
 
 
         Dim SaveFile As New System.Windows.Forms.SaveFileDialog()
@@ -106,11 +100,11 @@ Module FileAccess
         ' FilterIndex is 1-based, so content types 0 to 2 map to filters 1 to 3. Any other index,
         ' including -1 with no selection, picks all files (4).
         Select Case MainWindow.Toolbar_Contenttype.SelectedIndex
-            Case 0
+            Case CONTENTTYPE_TEXT
                 typesel = 1
-            Case 1
+            Case CONTENTTYPE_HTML
                 typesel = 2
-            Case 2
+            Case CONTENTTYPE_INIF
                 typesel = 3
             Case Else
                 typesel = 4
@@ -159,7 +153,7 @@ Module FileAccess
 
                 ShowOpenedText(ftext, enc, Filepath)
             Catch ex As Exception
-                ErrorDialog(1)
+                ErrorDialog(_ERROR.FILE_ACCESS)
             End Try
 
         End If
@@ -215,7 +209,7 @@ Module FileAccess
             SetActiveFile(Filepath)
             MainWindow.EditControl1.EditBox.Modified = False
         Catch ex As Exception
-            ErrorDialog(1)
+            ErrorDialog(_ERROR.FILE_ACCESS)
         End Try
 
     End Sub
@@ -238,13 +232,13 @@ Module FileAccess
         Dim typsel As Byte
 
         If (ext = ".htm") Then
-            typsel = 1
+            typsel = CONTENTTYPE_HTML
         ElseIf (ext = ".html") Then
-            typsel = 1
+            typsel = CONTENTTYPE_HTML
         ElseIf (ext = ".ini") Then
-            typsel = 2
+            typsel = CONTENTTYPE_INIF
         Else
-            typsel = 0
+            typsel = CONTENTTYPE_TEXT
         End If
 
         MainWindow.Toolbar_Contenttype.SelectedIndex = typsel

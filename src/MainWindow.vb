@@ -9,7 +9,7 @@ Public Class MainWindow
     Public Sub SetTitleFileName(Optional ByVal title As String = "無題")
         ' The project name goes in first, then the title. A title of "a.txt" gives "a.txt - "
         ' followed by the project name.
-        Me.Text = Regex.Replace(Regex.Replace("%1 - %2", "%2", My.Settings._ProjectName), "%1", title)
+        Me.Text = Regex.Replace(Regex.Replace(MAINWINDOW_TITLE_TEXT, "%2", My.Settings._ProjectName), "%1", title)
     End Sub
     ''' <summary>
     ''' Nothing leaves the left label unchanged, and an empty string resets it to "コマンド".
@@ -89,7 +89,7 @@ Public Class MainWindow
             SetTitleFileName("無題")
             LoadProfile(1)
         Catch
-            OnError.ErrorDialog(0)
+            OnError.ErrorDialog(_ERROR.OBJECT_NULL)
             Exit Sub
         End Try
     End Sub
@@ -121,7 +121,7 @@ Public Class MainWindow
     Private Sub Open(ByVal sender As Object, ByVal e As System.EventArgs) Handles Toolbar_Open.Click, Filemenu_Open.Click
         ' The filter has four pairs, so FilterIndex runs 1 to 4 in this order. The same string is
         ' used for saving.
-        FileAccess.FileOpen(FileAccess.FileOpenDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"))
+        FileAccess.FileOpen(FileAccess.FileOpenDialog(DIALOG_FILEOPEN_FILTER_DEF))
     End Sub
 
     Private Sub Toolmenu_Option_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toolmenu_Option.Click
@@ -160,7 +160,7 @@ Public Class MainWindow
         FileAccess.SaveOn()
     End Sub
     Private Sub SaveOnName(ByVal sender As Object, ByVal e As System.EventArgs) Handles Filemenu_Namedsave.Click
-        FileAccess.FileSave(FileAccess.FileSaveDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"), EditControl1.EditBox.Text)
+        FileAccess.FileSave(FileAccess.FileSaveDialog(DIALOG_FILEOPEN_FILTER_DEF), EditControl1.EditBox.Text)
     End Sub
 #End Region
 
@@ -179,11 +179,11 @@ Public Class MainWindow
     ''' </summary>
     Public Sub ChangeContentType()
         Select Case Toolbar_Contenttype.SelectedIndex
-            Case 0  'テキスト・対象外
+            Case CONTENTTYPE_TEXT  'テキスト・対象外
                 Formatmenu_Br.Visible = False
-            Case 1  'HTML
+            Case CONTENTTYPE_HTML  'HTML
                 Formatmenu_Br.Visible = True
-            Case 2  'iniファイル・対象外
+            Case CONTENTTYPE_INIF  'iniファイル・対象外
                 Formatmenu_Br.Visible = False
         End Select
         My.Settings.ContentType = Toolbar_Contenttype.SelectedIndex
@@ -244,7 +244,7 @@ Public Class MainWindow
         If AccessControl.ChkEdited() Then
             Select Case Common.FileSaveQuestion()
                 Case DialogResult.Yes
-                    FileAccess.FileSave(FileAccess.FileSaveDialog("テキストファイル(*.txt)|*.txt|HTMLファイル(*.html;*.htm)|*.html;*.htm|構成ファイル(*.ini)|*.ini|すべてのファイル(*.*)|*.*"), AccessControl.EditingText())
+                    FileAccess.FileSave(FileAccess.FileSaveDialog(DIALOG_FILEOPEN_FILTER_DEF), AccessControl.EditingText())
                     If AccessControl.ChkEdited() Then Exit Sub
                 Case DialogResult.Cancel
                     Exit Sub
@@ -255,7 +255,7 @@ Public Class MainWindow
     End Sub
 
     Private Sub Editmenu_Dateandtime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Editmenu_Dateandtime.Click
-        EditControl1.Insert(Consts.GetTime(), False, "%TEXT")
+        EditControl1.Insert(Consts.GetTime(), False, EDIT_MASK_DEFAULT)
     End Sub
     Private Sub Editmenu_Insert_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Editmenu_Insert.Click
         EditControl1.ShowSnippets(Nothing, Nothing)

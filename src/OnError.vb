@@ -8,13 +8,13 @@ Public Module OnError
         Try
             Dim ErrorMes As String = "不明なエラーです。"
             Select Case Code
-                Case 0
+                Case _ERROR.OBJECT_NULL
                     ErrorMes = "無効なオブジェクトへのアクセスが発生しました"
-                Case 1
+                Case _ERROR.FILE_ACCESS
                     ErrorMes = "ファイル処理中に例外が発生しました"
-                Case 2
+                Case _ERROR.ON_INTERNET
                     ErrorMes = "ネットワーク関連のエラーが発生しました"
-                Case 3
+                Case _ERROR.EDITCONTROL
                     ErrorMes = "テキスト エディタに例外処理が発生しています"
             End Select
 
@@ -55,7 +55,7 @@ Public Module OnError
     End Sub
 
     ''' <summary>
-    ''' Values match the Case numbers in ErrorDialog; pass them with CInt.
+    ''' The codes that ErrorDialog takes; each has its own message there.
     ''' </summary>
     Public Enum _ERROR As Integer
         OBJECT_NULL = 0
