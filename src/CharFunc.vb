@@ -6,25 +6,25 @@ Public Class CharFunc
     Public Shared Function GetCode(ByVal byts() As Byte) As System.Text.Encoding
         Dim iLen As Integer = byts.Length
 
-        Dim bIsBinary As Integer = 0
-        Dim bIsUTF16File As Integer = 0
+        Dim iBinary As Integer = 0
+        Dim iUTF16 As Integer = 0
         For i As Integer = 0 To iLen - 1
             ' Bytes 0x00 to 0x06, 0x7F or 0xFF mark the data as non-text, and any one of them ends
             ' detection after this loop.
             If byts(i) <= &H6 OrElse byts(i) = &H7F OrElse byts(i) = &HFF Then
-                bIsBinary += 1
+                iBinary += 1
                 ' A zero byte after an ASCII-range byte, not at either end, counts as UTF-16LE
                 ' evidence; one such pair is enough.
                 If iLen - 1 > i AndAlso byts(i) = &H0 AndAlso i > 0 Then
                     If byts(i - 1) <= &H7F Then
-                        bIsUTF16File += 1
+                        iUTF16 += 1
                     End If
                 End If
             End If
         Next
 
-        If bIsBinary > 0 Then
-            If bIsUTF16File > 0 Then
+        If iBinary > 0 Then
+            If iUTF16 > 0 Then
                 Return System.Text.Encoding.Unicode
             Else
                 Return Nothing

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Text
 Imports System.Text.RegularExpressions
-Imports System.Text.UTF8Encoding
 
 Module FileAccess
     ''' <summary>
