@@ -51,11 +51,10 @@ Public Class CodeAdd
                         Case "textcolor"
                             ' Cancelling the prompt returns an empty string, so the tag is still
                             ' inserted with an empty colour value.
-                            .Insert(Regex.Replace(HTML_TEXT_COLOR, HTML_TEXT_COLOR_MASK, InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
+                            .Insert(HTML_TEXT_COLOR.Replace(HTML_TEXT_COLOR_MASK, InputBox("#RRGGBB形式の色を指定してください", "色属性の指定", "#0000FF")), True, EDIT_MASK_DEFAULT)
                         Case "link"
-                            ' Cancelling here likewise inserts the link with an empty href. As in Insert, a
-                            ' "$" typed here is doubled so that it goes in literally.
-                            .Insert(Regex.Replace(HTML_FILE_LINK, HTML_FILE_LINK_MASK, InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "").Replace("$", "$$")), True, EDIT_MASK_DEFAULT)
+                            ' Cancelling here likewise inserts the link with an empty href.
+                            .Insert(HTML_FILE_LINK.Replace(HTML_FILE_LINK_MASK, InputBox("リンク先のファイル名を指定してください" & vbCrLf & "(相対パス/絶対パス 両方可)", "リンクの挿入", "")), True, EDIT_MASK_DEFAULT)
                     End Select
                 End With
 
